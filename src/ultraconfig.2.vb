@@ -1,0 +1,4 @@
+Partial Public Class ultraconfig
+    Inherits System.Windows.Forms.Form
+
+End Class
