@@ -204,6 +204,7 @@ Partial Public Class ultraconfig
         Me.Hbox.Size = New System.Drawing.Size(48, 20)
         Me.Hbox.TabIndex = 5
         Me.Hbox.Text = ""
+        Me.Hbox.Enabled = False
         Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label9.Location = New System.Drawing.Point(96, 72)
         Me.Label9.Name = "Label9"
@@ -216,6 +217,7 @@ Partial Public Class ultraconfig
         Me.Wbox.Size = New System.Drawing.Size(48, 20)
         Me.Wbox.TabIndex = 4
         Me.Wbox.Text = ""
+        Me.Wbox.Enabled = False
         Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(8, 72)
         Me.Label3.Name = "Label3"

@@ -132,64 +132,64 @@ Partial Public Class ultraconfig
         ' scanning after a match.
         For i = 0 To myAL.Count - 1
             If myAL(i) = C2in Then
-                ComboBox2.Text = ComboBox2.Items(i)
+                ComboBox2.SelectedIndex = i
 
 
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C3in Then
-                ComboBox3.Text = ComboBox3.Items(i)
+                ComboBox3.SelectedIndex = i
 
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C4in Then
-                ComboBox4.Text = ComboBox4.Items(i)
+                ComboBox4.SelectedIndex = i
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C5in Then
-                ComboBox5.Text = ComboBox5.Items(i)
+                ComboBox5.SelectedIndex = i
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C6in Then
-                ComboBox6.Text = ComboBox6.Items(i)
+                ComboBox6.SelectedIndex = i
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C7in Then
-                ComboBox7.Text = ComboBox7.Items(i)
+                ComboBox7.SelectedIndex = i
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C8in Then
-                ComboBox8.Text = ComboBox8.Items(i)
+                ComboBox8.SelectedIndex = i
 
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C9in Then
-                ComboBox9.Text = ComboBox9.Items(i)
+                ComboBox9.SelectedIndex = i
 
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C10in Then
-                ComboBox10.Text = ComboBox10.Items(i)
+                ComboBox10.SelectedIndex = i
 
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C11in Then
-                ComboBox11.Text = ComboBox11.Items(i)
+                ComboBox11.SelectedIndex = i
 
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C12in Then
-                ComboBox12.Text = ComboBox12.Items(i)
+                ComboBox12.SelectedIndex = i
 
 
             End If
@@ -197,14 +197,14 @@ Partial Public Class ultraconfig
 
         For i = 0 To myAL.Count - 1
             If myAL(i) = C20in Then
-                ComboBox20.Text = ComboBox20.Items(i)
+                ComboBox20.SelectedIndex = i
 
 
             End If
         Next
         For i = 0 To myAL.Count - 1
             If myAL(i) = C26in Then
-                ComboBox26.Text = ComboBox26.Items(i)
+                ComboBox26.SelectedIndex = i
 
 
             End If
