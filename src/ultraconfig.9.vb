@@ -406,6 +406,39 @@ Partial Public Class ultraconfig
         If LoadFinish Then GC.Collect()
     End Sub
 
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
+        ' The group boxes of each section tile the same area, so only the chosen section's show.
+        Dim Section As String = ListBox1.Text
+        GroupBox2.Visible = Section = "Paths"
+        GroupBox21.Visible = Section = "Paths"
+        GroupBox20.Visible = Section = "Paths"
+        GroupBox11.Visible = Section = "Paths"
+        GroupBox28.Visible = Section = "Controls"
+        GroupBox8.Visible = Section = "Controls"
+        GroupBox18.Visible = Section = "Controls"
+        GroupBox29.Visible = Section = "Controls"
+        GroupBox9.Visible = Section = "Controls"
+        GroupBox27.Visible = Section = "Visual Elements"
+        GroupBox1.Visible = Section = "Visual Elements"
+        GroupBox3.Visible = Section = "Visual Elements"
+        GroupBox4.Visible = Section = "Visual Elements"
+        GroupBox10.Visible = Section = "Visual Elements"
+        GroupBox17.Visible = Section = "Visual Elements"
+        GroupBox37.Visible = Section = "Visual Elements"
+        GroupBox5.Visible = Section = "Visual Elements"
+        GroupBox36.Visible = Section = "Visual Elements"
+        GroupBox13.Visible = Section = "Sound"
+        GroupBox19.Visible = Section = "Sound"
+        GroupBox22.Visible = Section = "Show / Hide"
+        GroupBox14.Visible = Section = "Show / Hide"
+        GroupBox6.Visible = Section = "Show / Hide"
+        GroupBox25.Visible = Section = "Show / Hide"
+        GroupBox16.Visible = Section = "Show / Hide"
+        GroupBox15.Visible = Section = "Startup / Shutdown"
+        GroupBox26.Visible = Section = "Startup / Shutdown"
+        GroupBox35.Visible = Section = "Startup / Shutdown"
+    End Sub
+
     Private Sub RadioButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.Click
         If RadioButton11.Checked Then
             MBC = "random"

@@ -1,0 +1,26 @@
+Public Class ConfigTabTests
+
+    <Fact>
+    Public Sub EachSectionShowsExactlyItsGroups()
+        Dim sections As New Dictionary(Of String, String) From {
+            {"Paths", "GroupBox2 GroupBox21 GroupBox20 GroupBox11"},
+            {"Controls", "GroupBox28 GroupBox8 GroupBox18 GroupBox29 GroupBox9"},
+            {"Visual Elements", "GroupBox27 GroupBox1 GroupBox3 GroupBox4 GroupBox10 GroupBox17 GroupBox37 GroupBox5 GroupBox36"},
+            {"Sound", "GroupBox13 GroupBox19"},
+            {"Show / Hide", "GroupBox22 GroupBox14 GroupBox6 GroupBox25 GroupBox16"},
+            {"Startup / Shutdown", "GroupBox15 GroupBox26 GroupBox35"}}
+        Using form = Open(StoredConfig())
+            form.TabControl1.SelectedTab = form.TabPage1
+            For Each section In sections
+                form.ListBox1.SelectedItem = section.Key
+                Application.DoEvents()
+                Dim shown As New List(Of String)
+                For Each group In form.TabPage1.Controls.OfType(Of GroupBox)()
+                    If group.Visible Then shown.Add(group.Name)
+                Next
+                Assert.Equal(section.Value.Split(" "c).OrderBy(Function(n) n), shown.OrderBy(Function(n) n))
+            Next
+        End Using
+    End Sub
+
+End Class
