@@ -673,14 +673,72 @@ Partial Public Class ultraconfig
 
     Private Sub WBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Wbox.TextChanged
         If LoadFinish = True Then
-            SaveAutoPlay()
+            SaveConfig()
         End If
 
     End Sub
 
     Private Sub HBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hbox.TextChanged
         If LoadFinish = True Then
-            SaveAutoPlay()
+            SaveConfig()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The three preset sizes set the width and height themselves and turn the custom boxes off.
+    ''' </summary>
+    Private Sub RB1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB1.Click
+        If RB1.Checked = True Then
+            ResW = "640"
+            ResH = "480"
+            Wbox.Enabled = False
+            Hbox.Enabled = False
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub RB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB2.Click
+        If RB2.Checked = True Then
+            ResW = "800"
+            ResH = "600"
+            Wbox.Enabled = False
+            Hbox.Enabled = False
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub RB3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB3.Click
+        If RB3.Checked = True Then
+            ResW = "1024"
+            ResH = "768"
+            Wbox.Enabled = False
+            Hbox.Enabled = False
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub RB4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB4.Click
+        If RB4.Checked = True Then
+            ' SaveConfig takes the width and height from the boxes while they are enabled.
+            Wbox.Enabled = True
+            Hbox.Enabled = True
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
         End If
 
     End Sub

@@ -23,4 +23,20 @@ Public Class ConfigTabTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ResolutionPresetsAndCustomSizeReachLinesOneAndTwo()
+        Using form = Open(StoredConfig())
+            form.TabControl1.SelectedTab = form.TabPage1
+            form.ListBox1.SelectedItem = "Visual Elements"
+            form.RB2.PerformClick()
+            Assert.Equal({"800", "600"}, Saved("config.ini").Take(2))
+            Assert.False(form.Wbox.Enabled)
+
+            form.RB4.PerformClick()
+            form.Wbox.Text = "1920"
+            form.Hbox.Text = "1080"
+            Assert.Equal({"1920", "1080"}, Saved("config.ini").Take(2))
+        End Using
+    End Sub
+
 End Class
