@@ -90,6 +90,97 @@ Partial Public Class ultraconfig
 
     End Sub
 
+    Private Sub CheckBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.Click
+        If CheckBox4.Checked = True Then
+            s1 = "1"
+        Else
+            s1 = "0"
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub CheckBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.Click
+        If CheckBox5.Checked = True Then
+            s2 = "1"
+        Else
+            s2 = "0"
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub CheckBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox6.Click
+        If CheckBox6.Checked = True Then
+            s3 = "1"
+        Else
+            s3 = "0"
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub CheckBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox7.Click
+        If CheckBox7.Checked = True Then
+            s4 = "1"
+        Else
+            s4 = "0"
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub CheckBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox8.Click
+        If CheckBox8.Checked = True Then
+            s5 = "1"
+        Else
+            s5 = "0"
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub CheckBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.Click
+        If CheckBox10.Checked = True Then
+            s6 = "1"
+        Else
+            s6 = "0"
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub CheckBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.Click
+        If CheckBox12.Checked = True Then
+            s7 = "1"
+        Else
+            s7 = "0"
+        End If
+
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
     Private Sub ComboBox17_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox17.GotFocus
         StatusBar1.Text = "The notation x/x means visible Upright/Cocktail Marquees"
     End Sub
@@ -508,6 +599,20 @@ Partial Public Class ultraconfig
 
     End Sub
 
+    Private Sub ComboBox13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox13.SelectedIndexChanged
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        If LoadFinish = True Then
+            SaveConfig()
+        End If
+
+    End Sub
+
     Private Sub ComboBox21_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox21.SelectedIndexChanged
         If LoadFinish = True Then
             SaveConfig()
@@ -739,6 +844,39 @@ Partial Public Class ultraconfig
 
         If LoadFinish = True Then
             SaveConfig()
+        End If
+
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        ' The font colour is kept as its red, green and blue in Label71 to Label73. Cancel changes
+        ' nothing.
+        ColorDialog1.Color = PictureBox1.BackColor
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            Label71.Text = ColorDialog1.Color.R
+            Label72.Text = ColorDialog1.Color.G
+            Label73.Text = ColorDialog1.Color.B
+            PictureBox1.BackColor = ColorDialog1.Color
+
+            If LoadFinish = True Then
+                SaveConfig()
+            End If
+        End If
+
+    End Sub
+
+    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
+        ' The marquee background colour, kept in Label74 to Label76 the same way.
+        ColorDialog1.Color = PictureBox5.BackColor
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then
+            Label74.Text = ColorDialog1.Color.R
+            Label75.Text = ColorDialog1.Color.G
+            Label76.Text = ColorDialog1.Color.B
+            PictureBox5.BackColor = ColorDialog1.Color
+
+            If LoadFinish = True Then
+                SaveConfig()
+            End If
         End If
 
     End Sub

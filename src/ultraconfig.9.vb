@@ -267,7 +267,7 @@ Partial Public Class ultraconfig
         If RadioButton4.Checked Then
             StartMeUp = ComboBox16.Text
         End If
-        ' Text matching no case leaves Zoom, MStyle or MMode unchanged. The same holds for
+        ' Text matching no case leaves Zoom, MStyle, MMode or CubeStyle unchanged. The same holds for
         ' MButtons.
         Select Case ComboBox17.Text
             Case "Small - 17/19 Marquees"
@@ -290,6 +290,16 @@ Partial Public Class ultraconfig
                 MMode = 1
             Case "Spinner: Left & Right"
                 MMode = 2
+        End Select
+        Select Case ComboBox13.Text
+            Case "Standard Cube"
+                CubeStyle = 1
+            Case "Rounded Cube"
+                CubeStyle = 2
+            Case "Oblong Cylinder"
+                CubeStyle = 3
+            Case "Phantom Zone"
+                CubeStyle = 4
         End Select
         ' CheckBox18 only adds a trailing "i" to either button mode.
         If CheckBox18.Checked Then

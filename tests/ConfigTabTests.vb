@@ -39,4 +39,32 @@ Public Class ConfigTabTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EachEventSoundBoxSavesItsLine()
+        Using form = Open(StoredConfig())
+            Dim boxes() As CheckBox = {form.CheckBox4, form.CheckBox5, form.CheckBox6, form.CheckBox7, form.CheckBox8, form.CheckBox10, form.CheckBox12}
+            For i As Integer = 0 To 6
+                Dim before As String = Saved("config.ini")(51 + i)
+                UserClick(boxes(i))
+                Assert.Equal(If(before = "1", "0", "1"), Saved("config.ini")(51 + i))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CubeStyleSelectionSavesItsNumber()
+        Using form = Open(StoredConfig())
+            form.ComboBox13.SelectedItem = "Phantom Zone"
+            Assert.Equal("4", Saved("config.ini")(47))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FontNameSelectionIsSaved()
+        Using form = Open(StoredConfig())
+            form.ComboBox1.SelectedIndex = form.ComboBox1.Items.Count - 1
+            Assert.Equal(form.ComboBox1.Items(form.ComboBox1.Items.Count - 1), Saved("config.ini")(12))
+        End Using
+    End Sub
+
 End Class

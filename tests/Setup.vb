@@ -33,6 +33,12 @@ Module Setup
         Return form
     End Function
 
+    ' A user's click on a control that has no PerformClick, such as a check box: OnClick ticks or
+    ' clears it and raises Click.
+    Public Sub UserClick(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     Public Function Saved(ByVal name As String) As String()
         Return File.ReadAllLines(Path.Combine(Cfg, name))
     End Function
