@@ -296,6 +296,30 @@ Partial Public Class ultraconfig
     End Sub
 
     ''' <summary>
+    ''' Each '...' button on the Config tab puts the chosen folder into the path box beside it,
+    ''' whose TextChanged handler saves it. Cancel changes nothing.
+    ''' </summary>
+    Private Sub PathButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button3.Click, Button9.Click, Button19.Click, Button20.Click, Button21.Click, Button22.Click, Button17.Click, Button18.Click, Button31.Click, Button32.Click
+        Dim PathBox As TextBox = Nothing
+        If sender Is Button1 Then PathBox = TextBox1
+        If sender Is Button3 Then PathBox = TextBox3
+        If sender Is Button9 Then PathBox = TextBox9
+        If sender Is Button19 Then PathBox = TextBox16
+        If sender Is Button20 Then PathBox = TextBox17
+        If sender Is Button21 Then PathBox = TextBox18
+        If sender Is Button22 Then PathBox = TextBox19
+        If sender Is Button17 Then PathBox = TextBox13
+        If sender Is Button18 Then PathBox = TextBox14
+        If sender Is Button31 Then PathBox = TextBox25
+        If sender Is Button32 Then PathBox = TextBox26
+
+        If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+            PathBox.Text = FolderBrowserDialog1.SelectedPath
+        End If
+
+    End Sub
+
+    ''' <summary>
     ''' Every start option except RadioButton4 disables ComboBox16 and sets a fixed StartMeUp value.
     ''' </summary>
     Private Sub RadioButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.Click
