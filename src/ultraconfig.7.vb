@@ -200,6 +200,22 @@ Partial Public Class ultraconfig
         StatusBar1.Text = ""
     End Sub
 
+    Private Sub KeyBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.GotFocus, ComboBox3.GotFocus, ComboBox4.GotFocus, ComboBox5.GotFocus, ComboBox6.GotFocus, ComboBox7.GotFocus, ComboBox8.GotFocus, ComboBox9.GotFocus, ComboBox10.GotFocus, ComboBox11.GotFocus, ComboBox12.GotFocus, ComboBox20.GotFocus
+        StatusBar1.Text = "Choose the key on your controls that does this; the keys can be changed when Controller Setup is Custom"
+    End Sub
+
+    Private Sub KeyBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.LostFocus, ComboBox3.LostFocus, ComboBox4.LostFocus, ComboBox5.LostFocus, ComboBox6.LostFocus, ComboBox7.LostFocus, ComboBox8.LostFocus, ComboBox9.LostFocus, ComboBox10.LostFocus, ComboBox11.LostFocus, ComboBox12.LostFocus, ComboBox20.LostFocus
+        StatusBar1.Text = ""
+    End Sub
+
+    Private Sub TextBox26_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox26.GotFocus
+        StatusBar1.Text = "This is the folder of MP3s that ultrastyle plays"
+    End Sub
+
+    Private Sub TextBox26_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox26.LostFocus
+        StatusBar1.Text = ""
+    End Sub
+
     Private Sub CheckBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.Click
         If CheckBox2.Checked = True Then
             ShowGameX = "1"
@@ -245,27 +261,27 @@ Partial Public Class ultraconfig
 
     End Sub
 
-    Private Sub CheckBox15_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox15.GotFocus
+    Private Sub CheckBox15_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox15.GotFocus
         StatusBar1.Text = "Check this box to run ultrastyle at startup, uncheck to remove from startup"
     End Sub
 
-    Private Sub CheckBox15_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox15.LostFocus
+    Private Sub CheckBox15_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox15.LostFocus
         StatusBar1.Text = ""
     End Sub
 
-    Private Sub TextBox22_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox22.GotFocus
+    Private Sub TextBox22_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox22.GotFocus
         StatusBar1.Text = "Event Sounds all share this volume level, valid range is 0-100"
     End Sub
 
-    Private Sub TextBox22_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox22.LostFocus
+    Private Sub TextBox22_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox22.LostFocus
         StatusBar1.Text = ""
     End Sub
 
-    Private Sub TextBox23_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox23.GotFocus
+    Private Sub TextBox23_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox23.GotFocus
         StatusBar1.Text = "MP3 Volume should be below Event Volume so you can still hear the Events, valid range is 0-100"
     End Sub
 
-    Private Sub TextBox23_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox23.LostFocus
+    Private Sub TextBox23_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox23.LostFocus
         StatusBar1.Text = ""
     End Sub
 
