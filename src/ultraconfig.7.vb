@@ -615,6 +615,37 @@ Partial Public Class ultraconfig
 
     End Sub
 
+    Private Sub ComboBox22_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox22.SelectedIndexChanged
+        ' Dump sets this box while loading, and the stored keys then stay as read.
+        If LoadFinish = True Then
+            If ComboBox22.Text = "Custom" Then
+                EnableCombos()
+            Else
+                ' The preset controllers all send MAME's default keyboard keys. The key boxes skip
+                ' their own saves while Preset is True, so the preset is saved once below.
+                Preset = True
+                ComboBox2.Text = "Up Arrow"
+                ComboBox3.Text = "Down Arrow"
+                ComboBox4.Text = "Left Arrow"
+                ComboBox5.Text = "Right Arrow"
+                ComboBox7.Text = "Left Alt/Menu"
+                ComboBox6.Text = "Space"
+                ComboBox8.Text = "Left Shift"
+                ComboBox11.Text = "Z"
+                ComboBox20.Text = "X"
+                ComboBox26.Text = "5"
+                ComboBox9.Text = "2"
+                ComboBox10.Text = "Left Control"
+                ComboBox12.Text = "ESCAPE"
+                DisableCombos()
+                Preset = False
+            End If
+
+            SaveConfig()
+        End If
+
+    End Sub
+
     Private Sub ComboBox25_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox25.SelectedIndexChanged
         ' Unlike ComboBox2 to 12, 20 and 26, these handlers save regardless of Preset.
         If LoadFinish = True Then

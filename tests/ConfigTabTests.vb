@@ -67,4 +67,22 @@ Public Class ConfigTabTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ControllerPresetSetsTheKeysInOneSaveAndCustomUnlocksThem()
+        Using form = Open(StoredConfig())
+            Dim stored() As String = Saved("config.ini")
+            form.ComboBox22.SelectedItem = "HotRod SE"
+            Assert.Equal("HotRod SE", Saved("config.ini")(69))
+            Assert.Equal({"200", "208", "203", "205", "57", "56", "42", "3", "29", "44", "1", "45", "6"}, Saved("config.ini").Skip(29).Take(13))
+            Assert.Equal(stored.Skip(29).Take(13), Saved("config.bak").Skip(29).Take(13))
+            Assert.False(form.ComboBox2.Enabled)
+
+            form.ComboBox22.SelectedItem = "Custom"
+            Assert.True(form.ComboBox2.Enabled)
+            form.ComboBox2.SelectedItem = "Home"
+            Assert.Equal("199", Saved("config.ini")(29))
+            Assert.Equal("Custom", Saved("config.ini")(69))
+        End Using
+    End Sub
+
 End Class
