@@ -482,6 +482,22 @@ Partial Public Class ultraconfig
 
     End Sub
 
+    Private Sub CheckBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.Click
+        If CheckBox3.Checked = True Then
+            ' The minutes can be changed only while AutoPlay is on.
+            TextBox15.Enabled = True
+            Ton = "1"
+        Else
+            TextBox15.Enabled = False
+            Ton = "0"
+        End If
+
+        If LoadFinish = True Then
+            SaveAutoPlay()
+        End If
+
+    End Sub
+
     ''' <summary>
     ''' This only saves; the handler sets no field of its own.
     ''' </summary>
