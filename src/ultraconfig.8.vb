@@ -496,9 +496,9 @@ Partial Public Class ultraconfig
         Me.ComboBox25.Items.Add("Exit ultrastyle")
         Me.ComboBox25.Text = ShutDown
 
-        ' FileMode.Open throws if the file is missing. There is no handler, so other.txt,
+        ' FileMode.Open throws if the file is missing. There is no handler, so Other.txt,
         ' readme1st.txt and release.txt must all exist, or the wizard text below is never set.
-        Dim myotherdoc As String = Application.StartupPath & "\cfg\other.txt"
+        Dim myotherdoc As String = Application.StartupPath & "\cfg\Other.txt"
         ' FileShare.Read lets other readers open the file at the same time.
         Dim myotherStream As New FileStream(myotherdoc, (FileMode.Open), FileAccess.Read, FileShare.Read)
         Dim myotherread As New StreamReader(myotherStream)
