@@ -1080,8 +1080,10 @@ Partial Public Class ultraconfig
 
     Private Sub TreeView1_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterCheck
         ' This works on SelectedNode, which MouseDown or the check-all loops set just before
-        ' Checked changes. Only top-level nodes are handled; a child's check changes nothing but
-        ' the label refresh.
+        ' Checked changes. Under Mono a checkbox click changes it before MouseDown runs, so the
+        ' changed node is selected here too. Only top-level nodes are handled; a child's check
+        ' changes nothing but the label refresh.
+        TreeView1.SelectedNode = e.Node
         If TreeView1.SelectedNode.Parent Is Nothing Then
             If TreeView1.SelectedNode.Checked = True Then
 
@@ -1177,6 +1179,7 @@ Partial Public Class ultraconfig
         If LoadFinish = True Then
             ' Unlike the other two trees, this whole block is skipped until loading finishes.
             ' Check states set during load leave text, colour and CNum untouched.
+            TreeView2.SelectedNode = e.Node
             If TreeView2.SelectedNode.Parent Is Nothing Then
 
 
@@ -1285,6 +1288,7 @@ Partial Public Class ultraconfig
     Private Sub TreeView3_AfterCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView3.AfterCheck
         ' The same rules as TreeView1_AfterCheck apply, with green marking, at least two required
         ' children, and Ac counting the games in the autoplay list.
+        TreeView3.SelectedNode = e.Node
         If TreeView3.SelectedNode.Parent Is Nothing Then
             If TreeView3.SelectedNode.Checked = True Then
 

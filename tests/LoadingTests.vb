@@ -1,9 +1,5 @@
 Public Class LoadingTests
 
-    Private Const RomInfo As String = "name=pacman" & vbLf & "Pac-Man" & vbLf & "pacman" & vbLf & "Namco" & vbLf & "1980" & vbLf &
-        "name=galaga" & vbLf & "Galaga" & vbLf & "galaga" & vbLf & "Namco" & vbLf & "1981" & vbLf &
-        "name=dkong" & vbLf & "Donkey Kong" & vbLf & "dkong" & vbLf & "Nintendo" & vbLf & "1981" & vbLf
-
     <Fact>
     Public Sub StartShowsTheStoredSettingsAndRecords()
         Dim stored() As String = StoredConfig()
@@ -13,7 +9,7 @@ Public Class LoadingTests
             "category.txt", "Shooter" & vbLf & "10" & vbLf & "8" & vbLf & "*Puzzle" & vbLf & "5" & vbLf & "4" & vbLf & "Racing" & vbLf & "7" & vbLf & "7" & vbLf,
             "favorites.ini", "name=galaga" & vbLf & "Galaga" & vbLf & "galaga" & vbLf & "Namco" & vbLf & "1981" & vbLf,
             "AutoPlay.txt", "1" & vbLf & "7" & vbLf & "pacman" & vbLf & "dkong" & vbLf,
-            "other.txt", "Tools")
+            "Other.txt", "Tools")
             Assert.Equal(7, form.TabControl1.TabPages.Count)
             Assert.Equal("C:\MAME", form.TextBox1.Text)
             Assert.Equal("mame.exe", form.TextBox4.Text)

@@ -16,6 +16,11 @@ Module Setup
             "1", "2", "2", "80", "40", "1", "0", "updni", "ZA", "1", "12", "0", "Custom"}
     End Function
 
+    ' Three five-line myrominfo.txt records; the game lists show the third line.
+    Public Const RomInfo As String = "name=pacman" & vbLf & "Pac-Man" & vbLf & "pacman" & vbLf & "Namco" & vbLf & "1980" & vbLf &
+        "name=galaga" & vbLf & "Galaga" & vbLf & "galaga" & vbLf & "Namco" & vbLf & "1981" & vbLf &
+        "name=dkong" & vbLf & "Donkey Kong" & vbLf & "dkong" & vbLf & "Nintendo" & vbLf & "1981" & vbLf
+
     ' Writes config.ini, the AutoPlay and other files the start opens, and any further files given
     ' as name and text pairs, then creates and shows the form.
     Public Function Open(ByVal config() As String, ByVal ParamArray files() As String) As Global.ultraconfig.ultraconfig
@@ -23,7 +28,7 @@ Module Setup
         Directory.CreateDirectory(Cfg)
         File.WriteAllLines(Path.Combine(Cfg, "config.ini"), config)
         File.WriteAllText(Path.Combine(Cfg, "AutoPlay.txt"), "0" & vbLf & "5" & vbLf)
-        File.WriteAllText(Path.Combine(Cfg, "other.txt"), "")
+        File.WriteAllText(Path.Combine(Cfg, "Other.txt"), "")
         For i As Integer = 0 To files.Length - 1 Step 2
             File.WriteAllText(Path.Combine(Cfg, files(i)), files(i + 1))
         Next
