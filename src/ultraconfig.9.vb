@@ -449,6 +449,31 @@ Partial Public Class ultraconfig
         GroupBox35.Visible = Section = "Startup / Shutdown"
     End Sub
 
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
+        ' Next stops at the last step, the one with the catver.ini / genrev.ini path.
+        If WizardStep < 3 Then WizardStep += 1
+        ShowWizardStep()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If WizardStep > 0 Then WizardStep -= 1
+        ShowWizardStep()
+    End Sub
+
+    ''' <summary>
+    ''' The group boxes of each wizard step tile the same area, so only the current step's show.
+    ''' </summary>
+    Private Sub ShowWizardStep()
+        GroupBox23.Visible = WizardStep = 0
+        GroupBox30.Visible = WizardStep = 1
+        GroupBox31.Visible = WizardStep = 1
+        GroupBox32.Visible = WizardStep = 2
+        GroupBox34.Visible = WizardStep = 3
+        GroupBox33.Visible = WizardStep = 3
+        GroupBox7.Visible = WizardStep = 3
+        Button2.Visible = WizardStep > 0
+    End Sub
+
     Private Sub RadioButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.Click
         If RadioButton11.Checked Then
             MBC = "random"

@@ -405,6 +405,8 @@ Partial Public Class ultraconfig
     Private ShowCBinfo As String
     Private MButtons As String
     Private NEX As Integer
+    ' The Setup Wizard's step, 0 (Setup Type) to 3 (the catver.ini / genrev.ini path).
+    Private WizardStep As Integer
     Private ShutDown As String
 
     ''' <summary>

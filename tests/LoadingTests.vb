@@ -9,7 +9,8 @@ Public Class LoadingTests
             "category.txt", "Shooter" & vbLf & "10" & vbLf & "8" & vbLf & "*Puzzle" & vbLf & "5" & vbLf & "4" & vbLf & "Racing" & vbLf & "7" & vbLf & "7" & vbLf,
             "favorites.ini", "name=galaga" & vbLf & "Galaga" & vbLf & "galaga" & vbLf & "Namco" & vbLf & "1981" & vbLf,
             "AutoPlay.txt", "1" & vbLf & "7" & vbLf & "pacman" & vbLf & "dkong" & vbLf,
-            "Other.txt", "Tools")
+            "Other.txt", "Tools",
+            "catpath.ini", "C:\MAME\catver.ini" & vbLf)
             Assert.Equal(7, form.TabControl1.TabPages.Count)
             Assert.Equal("C:\MAME", form.TextBox1.Text)
             Assert.Equal("mame.exe", form.TextBox4.Text)
@@ -27,6 +28,7 @@ Public Class LoadingTests
             Assert.True(form.CheckBox3.Checked)
             Assert.Equal("7", form.TextBox15.Text)
             Assert.Equal("Tools", form.TextBox28.Text)
+            Assert.Equal("C:\MAME\catver.ini", form.TextBox20.Text)
             Assert.Equal(File.ReadAllText(Path.Combine(Application.StartupPath, "readme1st.txt")), form.TextBox24.Text)
             Assert.Equal("Welcome to the Setup Wizard", form.Label8.Text)
         End Using
