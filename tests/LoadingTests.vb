@@ -30,6 +30,7 @@ Public Class LoadingTests
             Assert.Equal("Tools", form.TextBox28.Text)
             Assert.Equal("C:\MAME\catver.ini", form.TextBox20.Text)
             Assert.Equal(File.ReadAllText(Path.Combine(Application.StartupPath, "readme1st.txt")), form.TextBox24.Text)
+            Assert.Equal(File.ReadAllText(Path.Combine(Application.StartupPath, "release.txt")), form.TextBox27.Text)
             Assert.Equal("Welcome to the Setup Wizard", form.Label8.Text)
         End Using
     End Sub
