@@ -233,27 +233,35 @@ Partial Public Class ultraconfig
         Dim key As RegistryKey
         ' The registry is changed at once on every click, independent of LoadFinish; StartUp is
         ' only the flag that gets saved.
-        If CheckBox15.Checked = True Then
-            StartUp = "1"
-            ' The key is opened writable because SetValue and DeleteValue need it. Writing under
-            ' LocalMachine needs administrator rights, and a Run entry there applies to every user
-            ' who signs in.
-            key = Registry.LocalMachine.OpenSubKey("Software\microsoft\windows\currentversion\run", True)
-            Dim myvalue As String = key.GetValue("ultrastyle")
-            If myvalue = Nothing Then
-                key.SetValue("ultrastyle", Application.StartupPath & "\ultrastyle.exe")
+        Try
+            If CheckBox15.Checked = True Then
+                StartUp = "1"
+                ' The key is opened writable because SetValue and DeleteValue need it. Writing under
+                ' LocalMachine needs administrator rights, and a Run entry there applies to every user
+                ' who signs in.
+                key = Registry.LocalMachine.OpenSubKey("Software\microsoft\windows\currentversion\run", True)
+                Dim myvalue As String = key.GetValue("ultrastyle")
+                If myvalue = Nothing Then
+                    key.SetValue("ultrastyle", Application.StartupPath & "\ultrastyle.exe")
+                End If
+                key.Close()
+            Else
+                StartUp = "0"
+
+                key = Registry.LocalMachine.OpenSubKey("Software\microsoft\windows\currentversion\run", True)
+                ' A missing value, e.g. when the box is unchecked without the entry ever having been
+                ' added, leaves nothing to delete.
+                key.DeleteValue("ultrastyle", False)
+                key.Close()
+
             End If
-            key.Close()
-        Else
-            StartUp = "0"
-
-            key = Registry.LocalMachine.OpenSubKey("Software\microsoft\windows\currentversion\run", True)
-            ' DeleteValue raises ArgumentException when the value is missing, e.g. when the box is
-            ' unchecked without the entry ever having been added.
-            key.DeleteValue("ultrastyle")
-            key.Close()
-
-        End If
+        Catch ex As System.Security.SecurityException
+            ' Without administrator rights the key can't be opened for writing; the box and StartUp
+            ' go back to what they were.
+            MsgBox("Run at startup could not be changed: " & ex.Message)
+            CheckBox15.Checked = Not CheckBox15.Checked
+            If CheckBox15.Checked Then StartUp = "1" Else StartUp = "0"
+        End Try
 
         If LoadFinish = True Then
             SaveConfig()

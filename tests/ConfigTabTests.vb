@@ -68,6 +68,25 @@ Public Class ConfigTabTests
     End Sub
 
     <Fact>
+    Public Sub RunAtStartupAddsAndRemovesTheRunEntryAndSavesTheFlag()
+        Registry.LocalMachine.CreateSubKey("Software\microsoft\windows\currentversion\run").Close()
+        Dim stored() As String = StoredConfig()
+        stored(68) = "1"
+        Using form = Open(stored)
+            ' Stored as on, but with no entry to remove.
+            UserClick(form.CheckBox15)
+            Assert.Equal("0", Saved("config.ini")(68))
+
+            UserClick(form.CheckBox15)
+            Assert.Equal("1", Saved("config.ini")(68))
+            Dim run As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\microsoft\windows\currentversion\run")
+            Assert.Equal(Application.StartupPath & "\ultrastyle.exe", run.GetValue("ultrastyle"))
+            UserClick(form.CheckBox15)
+            Assert.Null(Registry.LocalMachine.OpenSubKey("Software\microsoft\windows\currentversion\run").GetValue("ultrastyle"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ControllerPresetSetsTheKeysInOneSaveAndCustomUnlocksThem()
         Using form = Open(StoredConfig())
             Dim stored() As String = Saved("config.ini")
