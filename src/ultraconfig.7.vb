@@ -387,8 +387,8 @@ Partial Public Class ultraconfig
 
     Private Sub RadioButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.Click
         If RadioButton4.Checked = True Then
-            ' No StartMeUp value is set here. It takes ComboBox16's text only when that selection
-            ' changes, so until then the previous value is saved.
+            ' No StartMeUp value is set here. SaveConfig takes ComboBox16's text while this button
+            ' is checked.
             ComboBox16.Enabled = True
 
         End If
