@@ -131,28 +131,32 @@ Partial Public Class ultraconfig
     End Function
     Public Function FillAP()
         Dim FileReader37 As String = System.Windows.Forms.Application.StartupPath & "\cfg\AutoPlay.txt"
-        Dim filestream37 As New System.IO.FileStream(FileReader37, IO.FileMode.Open, IO.FileAccess.Read, System.IO.FileShare.Read)
-        Dim sr37 As New System.IO.StreamReader(filestream37)
-        Ton = sr37.ReadLine
-        Time = sr37.ReadLine
-        Dim myAP As String = ""
-        Do While sr37.Peek() <> -1
-            myAP = sr37.ReadLine
-            Dim myTreeNode As Windows.Forms.TreeNode
-            For Each myTreeNode In TreeView3.Nodes
-                ' The names in myrominfo.txt carry a "name=" prefix, which AutoPlay.txt does not
-                ' store, so it is added before comparing.
-                If myTreeNode.Nodes(1).Text = "name=" & myAP Then
-                    TreeView3.SelectedNode = myTreeNode
-                    myTreeNode.Checked = True
+        Dim myFile6 As System.IO.FileInfo = New System.IO.FileInfo(FileReader37)
+        ' Until the first save writes AutoPlay.txt, AutoPlay starts off with no games.
+        If myFile6.Exists Then
+            Dim filestream37 As New System.IO.FileStream(FileReader37, IO.FileMode.Open, IO.FileAccess.Read, System.IO.FileShare.Read)
+            Dim sr37 As New System.IO.StreamReader(filestream37)
+            Ton = sr37.ReadLine
+            Time = sr37.ReadLine
+            Dim myAP As String = ""
+            Do While sr37.Peek() <> -1
+                myAP = sr37.ReadLine
+                Dim myTreeNode As Windows.Forms.TreeNode
+                For Each myTreeNode In TreeView3.Nodes
+                    ' The names in myrominfo.txt carry a "name=" prefix, which AutoPlay.txt does not
+                    ' store, so it is added before comparing.
+                    If myTreeNode.Nodes(1).Text = "name=" & myAP Then
+                        TreeView3.SelectedNode = myTreeNode
+                        myTreeNode.Checked = True
 
 
-                End If
-            Next
+                    End If
+                Next
 
-        Loop
-        sr37.Close()
-        filestream37.Close()
+            Loop
+            sr37.Close()
+            filestream37.Close()
+        End If
         Label50.Text = tgnum.ToString & " games total"
         Label51.Text = Ac.ToString & " games available for AutoPlay"
 
@@ -503,12 +507,12 @@ Partial Public Class ultraconfig
     End Sub
 
     ''' <summary>
-    ''' Moves the selected category up one place. A node must be selected, since Clone is called
-    ''' before any check. The clone carries the child nodes, so both number lines move with the
-    ''' name.
+    ''' Moves the selected category up one place; with no node selected nothing moves. The clone
+    ''' carries the child nodes, so both number lines move with the name.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim selected As TreeNode = TreeView2.SelectedNode
+        If selected Is Nothing Then Exit Sub
         Dim myCopy As TreeNode = selected.Clone()
 
         ' Check that SelectNode has no parent node, i.e., it is a rootNode
@@ -533,10 +537,12 @@ Partial Public Class ultraconfig
     End Sub
 
     ''' <summary>
-    ''' Moves the selected category down one place. It has the same precondition as Button6.
+    ''' Moves the selected category down one place; like Button6, it does nothing with no node
+    ''' selected.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim selected As TreeNode = TreeView2.SelectedNode
+        If selected Is Nothing Then Exit Sub
         Dim myCopy As TreeNode = selected.Clone()
 
         'Check that SelectNode is a rootNode

@@ -31,6 +31,10 @@ Public Class ListTests
     Public Sub UntickingHidesACategoryAndTheArrowsMoveIt()
         Using form = Open(StoredConfig(), "category.txt", "Shooter" & vbLf & "10" & vbLf & "8" & vbLf & "Racing" & vbLf & "7" & vbLf & "7" & vbLf)
             form.TabControl1.SelectedTab = form.TabPage2
+            ' No category is selected yet: the arrows move nothing.
+            form.Button6.PerformClick()
+            form.Button7.PerformClick()
+            Assert.Equal({"Shooter", "10", "8", "Racing", "7", "7"}, Saved("category.txt"))
             form.TreeView2.SelectedNode = form.TreeView2.Nodes(1)
             form.TreeView2.Nodes(0).Checked = False
             Assert.Equal({"*Shooter", "10", "8", "Racing", "7", "7"}, Saved("category.txt"))

@@ -36,6 +36,15 @@ Public Class LoadingTests
     End Sub
 
     <Fact>
+    Public Sub StartWithoutAutoPlayTxtLeavesAutoPlayOff()
+        Using form = Open(StoredConfig(), "myrominfo.txt", RomInfo, "AutoPlay.txt", Nothing)
+            Assert.False(form.CheckBox3.Checked)
+            Assert.False(form.TextBox15.Enabled)
+            Assert.Equal("0 games available for AutoPlay", form.Label51.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveRightAfterLoadingWritesConfigBackLineForLine()
         Dim stored() As String = StoredConfig()
         Using form = Open(stored)

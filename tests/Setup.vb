@@ -22,7 +22,7 @@ Module Setup
         "name=dkong" & vbLf & "Donkey Kong" & vbLf & "dkong" & vbLf & "Nintendo" & vbLf & "1981" & vbLf
 
     ' Writes config.ini, the AutoPlay and other files the start opens, and any further files given
-    ' as name and text pairs, then creates and shows the form.
+    ' as name and text pairs (Nothing deletes the file), then creates and shows the form.
     Public Function Open(ByVal config() As String, ByVal ParamArray files() As String) As Global.ultraconfig.ultraconfig
         If Directory.Exists(Cfg) Then Directory.Delete(Cfg, True)
         Directory.CreateDirectory(Cfg)
@@ -30,7 +30,7 @@ Module Setup
         File.WriteAllText(Path.Combine(Cfg, "AutoPlay.txt"), "0" & vbLf & "5" & vbLf)
         File.WriteAllText(Path.Combine(Cfg, "Other.txt"), "")
         For i As Integer = 0 To files.Length - 1 Step 2
-            File.WriteAllText(Path.Combine(Cfg, files(i)), files(i + 1))
+            If files(i + 1) Is Nothing Then File.Delete(Path.Combine(Cfg, files(i))) Else File.WriteAllText(Path.Combine(Cfg, files(i)), files(i + 1))
         Next
         Dim form As New Global.ultraconfig.ultraconfig()
         form.Show()
