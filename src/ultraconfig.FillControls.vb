@@ -7,7 +7,7 @@ Partial Public Class ultraconfig
     ''' myAL to mean item i in each mapping combo box, so this order must match the item order
     ''' FillComboBox gives.
     ''' </summary>
-    Public Function Dump()
+    Public Sub Dump()
         myAL.Add("1")
         myAL.Add("2")
         myAL.Add("3")
@@ -223,8 +223,8 @@ Partial Public Class ultraconfig
             DisableCombos()
         End If
 
-    End Function
-    Public Function Fillout()
+    End Sub
+    Public Sub Fillout()
         Dim favfold As New System.IO.FileInfo(Application.StartupPath & "\cfg\favorites.ini")
 
         ' Only these three exact strings match a preset. Any other pair, e.g. "1280x1024", selects
@@ -530,12 +530,12 @@ Partial Public Class ultraconfig
         ' The version combo always starts on the newer option, whatever was chosen before.
         NEX = 2
 
-    End Function
+    End Sub
     ''' <summary>
     ''' Each box is set to white before it is disabled. EnableCombos re-enables the boxes but does
     ''' not change BackColor.
     ''' </summary>
-    Public Function DisableCombos()
+    Public Sub DisableCombos()
         Me.ComboBox2.BackColor = Color.White
         Me.ComboBox3.BackColor = Color.White
         Me.ComboBox4.BackColor = Color.White
@@ -562,8 +562,8 @@ Partial Public Class ultraconfig
         Me.ComboBox10.Enabled = False
         Me.ComboBox12.Enabled = False
         Me.ComboBox26.Enabled = False
-    End Function
-    Public Function EnableCombos()
+    End Sub
+    Public Sub EnableCombos()
         Me.ComboBox2.Enabled = True
         Me.ComboBox3.Enabled = True
         Me.ComboBox4.Enabled = True
@@ -577,12 +577,12 @@ Partial Public Class ultraconfig
         Me.ComboBox10.Enabled = True
         Me.ComboBox12.Enabled = True
         Me.ComboBox26.Enabled = True
-    End Function
+    End Sub
     ''' <summary>
     ''' Builds one tree node per game from cfg\myrominfo.txt. If the file is absent, nothing is
     ''' added and tgnum stays 0.
     ''' </summary>
-    Public Function FillTree1()
+    Public Sub FillTree1()
         Dim myMrinfo As New System.IO.FileInfo(Application.StartupPath & "\cfg\myrominfo.txt")
 
         ' Fnum is only reset here. tgnum ends as the number of game nodes added.
@@ -622,6 +622,6 @@ Partial Public Class ultraconfig
             myRead.Close()
             myStream.Close()
         End If
-    End Function
+    End Sub
 
 End Class

@@ -6,7 +6,7 @@ Partial Public Class ultraconfig
     ''' category.txt holds three-line records: name, number, second number. The file must hold a
     ''' whole number of records, because each pass reads all three lines.
     ''' </summary>
-    Public Function FillTree2()
+    Public Sub FillTree2()
         Dim myFile3 As System.IO.FileInfo = New System.IO.FileInfo(System.Windows.Forms.Application.StartupPath & "\cfg\category.txt")
         Dim FileReader34 As String
         TCNum = 0
@@ -55,13 +55,13 @@ Partial Public Class ultraconfig
         Label40.Text = TCNum.ToString & " categories total"
         Label41.Text = CNum.ToString & " categories available in ultrastyle"
 
-    End Function
+    End Sub
     ''' <summary>
     ''' myrominfo.txt holds five-line records: name, description, rom, bios, date. bios and the date
     ''' are read only to move to the next record. The node text is the rom, child 0 is the
     ''' description and child 1 is the name line.
     ''' </summary>
-    Public Function FillTree3()
+    Public Sub FillTree3()
         Dim myFile5 As System.IO.FileInfo = New System.IO.FileInfo(System.Windows.Forms.Application.StartupPath & "\cfg\myrominfo.txt")
         Dim FileReader36 As String
         If myFile5.Exists Then
@@ -90,12 +90,12 @@ Partial Public Class ultraconfig
         End If
 
 
-    End Function
+    End Sub
     ''' <summary>
     ''' favorites.ini holds five-line records with the rom first, which is the same layout SaveFav
     ''' writes. The four reads into Rnum only skip the rest of the record.
     ''' </summary>
-    Public Function FillFavs()
+    Public Sub FillFavs()
         Dim myFile4 As System.IO.FileInfo = New System.IO.FileInfo(System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini")
         Dim FileReader35 As String
         Dim Rnum As String
@@ -128,8 +128,8 @@ Partial Public Class ultraconfig
         Label34.Text = tgnum.ToString & " games total"
         Label35.Text = Fnum.ToString & " games available in favorites"
 
-    End Function
-    Public Function FillAP()
+    End Sub
+    Public Sub FillAP()
         Dim FileReader37 As String = System.Windows.Forms.Application.StartupPath & "\cfg\AutoPlay.txt"
         Dim myFile6 As System.IO.FileInfo = New System.IO.FileInfo(FileReader37)
         ' Until the first save writes AutoPlay.txt, AutoPlay starts off with no games.
@@ -170,8 +170,8 @@ Partial Public Class ultraconfig
         End If
 
 
-    End Function
-    Public Function FillList()
+    End Sub
+    Public Sub FillList()
         ListBox1.Items.Add("Paths")
         ListBox1.Items.Add("Controls")
         ListBox1.Items.Add("Visual Elements")
@@ -179,12 +179,12 @@ Partial Public Class ultraconfig
         ListBox1.Items.Add("Show / Hide")
         ListBox1.Items.Add("Startup / Shutdown")
         ListBox1.SelectedIndex = 0
-    End Function
+    End Sub
     ''' <summary>
     ''' Favourites are chosen by a leading "*" on the node text, not by the Checked state. The five
     ''' lines are written rom first to match what FillFavs reads.
     ''' </summary>
-    Public Function SaveFav()
+    Public Sub SaveFav()
         Dim FileReader5 As String = System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini"
         Dim filestream5 As New System.IO.FileStream(FileReader5, System.IO.FileMode.Create, System.IO.FileAccess.Write, FileShare.ReadWrite)
         Dim sw5 As New System.IO.StreamWriter(filestream5)
@@ -209,12 +209,12 @@ Partial Public Class ultraconfig
         sw5.Flush()
         sw5.Close()
         filestream5.Close()
-    End Function
+    End Sub
     ''' <summary>
     ''' The "*" on hidden category names is written as it stands, so the hidden state survives the
     ''' next FillTree2.
     ''' </summary>
-    Public Function SaveCat()
+    Public Sub SaveCat()
         If TreeView2.Enabled Then
             Dim FileReader7 As String = System.Windows.Forms.Application.StartupPath & "\cfg\category.txt"
             Dim filestream7 As New System.IO.FileStream(FileReader7, System.IO.FileMode.Create, System.IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
@@ -233,8 +233,8 @@ Partial Public Class ultraconfig
             sw7.Close()
             filestream7.Close()
         End If
-    End Function
-    Public Function SaveAutoPlay()
+    End Sub
+    Public Sub SaveAutoPlay()
         Dim FileReader6 As String = System.Windows.Forms.Application.StartupPath & "\cfg\AutoPlay.txt"
         Dim filestream6 As New System.IO.FileStream(FileReader6, IO.FileMode.Create, IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
         Dim sw6 As New System.IO.StreamWriter(filestream6)
@@ -255,8 +255,8 @@ Partial Public Class ultraconfig
         sw6.Flush()
         sw6.Close()
         filestream6.Close()
-    End Function
-    Public Function SaveConfig()
+    End Sub
+    Public Sub SaveConfig()
 
         ' The backup has to be made before FileMode.Create below truncates config.ini. FileCopy
         ' overwrites an existing config.bak and throws if config.ini is absent.
@@ -403,8 +403,8 @@ Partial Public Class ultraconfig
         sw4.Flush()
         sw4.Close()
         filestream4.Close()
-    End Function
-    Public Function SaveOther()
+    End Sub
+    Public Sub SaveOther()
         Dim FileReader8 As String = System.Windows.Forms.Application.StartupPath & "\cfg\Other.txt"
         Dim filestream8 As New System.IO.FileStream(FileReader8, System.IO.FileMode.Create, System.IO.FileAccess.Write, FileShare.ReadWrite)
         Dim sw8 As New System.IO.StreamWriter(filestream8)
@@ -414,7 +414,7 @@ Partial Public Class ultraconfig
         sw8.Flush()
         sw8.Close()
         filestream8.Close()
-    End Function
+    End Sub
 
     Private Sub TabControl1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.Click
         If LoadFinish Then GC.Collect()
