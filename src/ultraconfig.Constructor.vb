@@ -53,7 +53,7 @@ Partial Public Class ultraconfig
         C12in = sr3.ReadLine '40
         C20in = sr3.ReadLine '41
         C26in = sr3.ReadLine '42
-        Scroll = sr3.ReadLine '43
+        ScrollStep = sr3.ReadLine '43
         ACMode = sr3.ReadLine '44
         Zoom = sr3.ReadLine '45
         CubeSpin = sr3.ReadLine '46
@@ -76,7 +76,7 @@ Partial Public Class ultraconfig
         ShowClock = sr3.ReadLine '63
         ShowCBinfo = sr3.ReadLine '64
         MButtons = sr3.ReadLine '65
-        DIR = sr3.ReadLine '66
+        WheelDirection = sr3.ReadLine '66
         Rotate = sr3.ReadLine '67
         speed = sr3.ReadLine '68
         StartUp = sr3.ReadLine '69

@@ -280,8 +280,8 @@ Partial Public Class ultraconfig
         ' The label text is converted back to integers here. MR, MG and MB must be numeric and in
         ' 0 to 255, or this line throws.
         Me.PictureBox5.BackColor = Color.FromArgb(Label74.Text, Label75.Text, Label76.Text)
-        ' Any DIR value other than "AZ" or "ZA" leaves both sort buttons unchecked.
-        Select Case DIR
+        ' Any WheelDirection value other than "AZ" or "ZA" leaves both direction buttons unchecked.
+        Select Case WheelDirection
             Case "AZ"
                 Me.RadioButton9.Checked = True
             Case "ZA"
@@ -336,11 +336,11 @@ Partial Public Class ultraconfig
             Me.CheckBox17.Checked = True
         End If
 
-        Me.TextBox7.Text = Scroll
+        Me.TextBox7.Text = ScrollStep
 
-        ' Both arrow labels echo the scroll step, e.g. Scroll 10 gives "Up 10 Games".
-        Me.Label23.Text = "Up " & Scroll.ToString & " Games"
-        Me.Label22.Text = "Down " & Scroll.ToString & " Games"
+        ' Both arrow labels echo the scroll step, e.g. ScrollStep 10 gives "Up 10 Games".
+        Me.Label23.Text = "Up " & ScrollStep.ToString & " Games"
+        Me.Label22.Text = "Down " & ScrollStep.ToString & " Games"
 
         Me.ComboBox13.Items.Add("Standard Cube")
         Me.ComboBox13.Items.Add("Rounded Cube")

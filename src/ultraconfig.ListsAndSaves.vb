@@ -395,7 +395,7 @@ Partial Public Class ultraconfig
         sw4.WriteLine(ShowClock) '63
         sw4.WriteLine(ShowCBinfo) '64
         sw4.WriteLine(MButtons) '65
-        sw4.WriteLine(DIR) '66
+        sw4.WriteLine(WheelDirection) '66
         sw4.WriteLine(Rotate) '67
         sw4.WriteLine(speed) '68
         sw4.WriteLine(StartUp) '69
@@ -494,14 +494,14 @@ Partial Public Class ultraconfig
 
     Private Sub RadioButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.Click
         If RadioButton9.Checked Then
-            DIR = "AZ"
+            WheelDirection = "AZ"
             If LoadFinish Then SaveConfig()
         End If
     End Sub
 
     Private Sub RadioButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.Click
         If RadioButton10.Checked Then
-            DIR = "ZA"
+            WheelDirection = "ZA"
             If LoadFinish Then SaveConfig()
         End If
     End Sub

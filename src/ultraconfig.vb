@@ -366,12 +366,7 @@ Partial Public Class ultraconfig
     Private speed As Integer
     Private ShowGameX As String
     Private tgnum As Integer
-    ''' <summary>
-    ''' This field shares its name with the Scroll event the form inherits from ScrollableControl.
-    ''' Inside this class the name refers to the field, so the event is reachable only through
-    ''' MyBase.
-    ''' </summary>
-    Private Scroll As Integer
+    Private ScrollStep As Integer
     ''' <summary>
     ''' Starts as Nothing. It must be created before anything is added to it or its Count is read,
     ''' or a NullReferenceException follows.
@@ -426,12 +421,6 @@ Partial Public Class ultraconfig
     Private MR As String
     Private MG As String
     Private MB As String
-    ''' <summary>
-    ''' VB names are not case sensitive, so this field hides the Dir function from
-    ''' Microsoft.VisualBasic everywhere in this class. A call written as Dir(x) here indexes this
-    ''' String and returns one Char. It does not list files, so the function must be called as
-    ''' FileSystem.Dir.
-    ''' </summary>
-    Private DIR As String
+    Private WheelDirection As String
 
 End Class
