@@ -229,9 +229,7 @@ Partial Public Class ultraconfig
 
         ' Only these three exact strings match a preset. Any other pair, e.g. "1280x1024", selects
         ' RB4 and puts the stored width and height into the enabled boxes.
-        Dim ResCmp As String = ResW & "x" & ResH
-
-        Select Case ResCmp
+        Select Case ResW & "x" & ResH
             Case "640x480"
                 Me.RB1.Select()
             Case "800x600"
@@ -444,8 +442,7 @@ Partial Public Class ultraconfig
         Me.TextBox20.Text = CatPath
 
         ' The Favorites choice is offered only when cfg\favorites.ini exists.
-        Dim favfold2 As Boolean = favfold.Exists
-        If favfold2 = True Then
+        If favfold.Exists Then
             Me.RadioButton2.Enabled = True
         Else
             Me.RadioButton2.Enabled = False
@@ -500,21 +497,21 @@ Partial Public Class ultraconfig
         ' readme1st.txt and release.txt must all exist, or the wizard text below is never set.
         Dim myotherdoc As String = Application.StartupPath & "\cfg\Other.txt"
         ' FileShare.Read lets other readers open the file at the same time.
-        Dim myotherStream As New FileStream(myotherdoc, (FileMode.Open), FileAccess.Read, FileShare.Read)
+        Dim myotherStream As New FileStream(myotherdoc, FileMode.Open, FileAccess.Read, FileShare.Read)
         Dim myotherread As New StreamReader(myotherStream)
         TextBox28.Text = myotherread.ReadToEnd
         myotherread.Close()
         myotherStream.Close()
 
         Dim myreadmedoc As String = Application.StartupPath & "\readme1st.txt"
-        Dim myreadmestream As New FileStream(myreadmedoc, (FileMode.Open), FileAccess.Read, FileShare.Read)
+        Dim myreadmestream As New FileStream(myreadmedoc, FileMode.Open, FileAccess.Read, FileShare.Read)
         Dim myreadmeread As New StreamReader(myreadmestream)
         TextBox24.Text = myreadmeread.ReadToEnd
         myreadmeread.Close()
         myreadmestream.Close()
 
         Dim myreleasedoc As String = Application.StartupPath & "\release.txt"
-        Dim myreleasestream As New FileStream(myreleasedoc, (FileMode.Open), FileAccess.Read, FileShare.Read)
+        Dim myreleasestream As New FileStream(myreleasedoc, FileMode.Open, FileAccess.Read, FileShare.Read)
         Dim myreleaseread As New StreamReader(myreleasestream)
         TextBox27.Text = myreleaseread.ReadToEnd
         myreleaseread.Close()
@@ -590,10 +587,9 @@ Partial Public Class ultraconfig
         tgnum = 0
 
         Dim myrom, mgame, mfull, rtype, rnum As String
-        Dim myMrinfo2 As Boolean = myMrinfo.Exists
-        If myMrinfo2 = True Then
+        If myMrinfo.Exists Then
             Dim FilePath As String = Application.StartupPath & "\cfg\myrominfo.txt"
-            Dim myStream As New FileStream(FilePath, (FileMode.Open), FileAccess.Read, FileShare.Read)
+            Dim myStream As New FileStream(FilePath, FileMode.Open, FileAccess.Read, FileShare.Read)
             Dim myRead As New StreamReader(myStream)
             Dim Node1 As TreeNode
 

@@ -20,9 +20,8 @@ Partial Public Class ultraconfig
 
 
     Private Sub ComboBox14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox14.SelectedIndexChanged
-        Dim Vert As String = ComboBox14.Text
         ' Any text other than these three leaves ACMode at its previous value.
-        Select Case Vert
+        Select Case ComboBox14.Text
             Case "Upright"
                 ACMode = "upright"
             Case "Cocktail - Clockwise"
@@ -297,10 +296,8 @@ Partial Public Class ultraconfig
 
         OpenFileDialog1.Filter = "Configuration Settings (*.ini)|*.ini"
 
-        ' ShowDialog returns a DialogResult. Stored in a String it becomes its number, so OK gives
-        ' "1" and CDbl("1") = 1. Cancel gives "2" and nothing is written.
-        Dim result As String = OpenFileDialog1.ShowDialog()
-        If CDbl(result) = 1 Then
+        ' Cancel writes nothing.
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             TextBox20.Text = OpenFileDialog1.FileName
 
 

@@ -191,8 +191,7 @@ Partial Public Class ultraconfig
         Dim myTreeNode As Windows.Forms.TreeNode
         Dim myDescription, myRom, myCreator, myYear As String
         For Each myTreeNode In TreeView1.Nodes
-            Star = myTreeNode.Text
-            If Star.StartsWith("*") Then
+            If myTreeNode.Text.StartsWith("*") Then
                 ' Drops the one-character "*" so the stored name has no marker.
                 Name = myTreeNode.Text.Substring(1)
                 myDescription = myTreeNode.Nodes(0).Text
@@ -221,13 +220,9 @@ Partial Public Class ultraconfig
             Dim sw7 As New System.IO.StreamWriter(filestream7)
             Dim mycategoryNode As Windows.Forms.TreeNode
             For Each mycategoryNode In TreeView2.Nodes
-                Dim myName, myNum, myCnum As String
-                myName = mycategoryNode.Text
-                myNum = mycategoryNode.Nodes(0).Text
-                myCnum = mycategoryNode.Nodes(1).Text
-                sw7.WriteLine(myName)
-                sw7.WriteLine(myNum)
-                sw7.WriteLine(myCnum)
+                sw7.WriteLine(mycategoryNode.Text)
+                sw7.WriteLine(mycategoryNode.Nodes(0).Text)
+                sw7.WriteLine(mycategoryNode.Nodes(1).Text)
             Next
             sw7.Flush()
             sw7.Close()
@@ -244,12 +239,10 @@ Partial Public Class ultraconfig
         sw6.WriteLine(TextBox15.Text)
         Dim myTreeNode As Windows.Forms.TreeNode
         For Each myTreeNode In TreeView3.Nodes
-            Star = myTreeNode.Text
-            If Star.StartsWith("*") Then
+            If myTreeNode.Text.StartsWith("*") Then
                 ' Strips the five characters of "name=" that FillAP adds for matching, so
                 ' "name=abc" is written as "abc".
-                Name = myTreeNode.Nodes(1).Text.Substring(5)
-                sw6.WriteLine(Name)
+                sw6.WriteLine(myTreeNode.Nodes(1).Text.Substring(5))
             End If
         Next
         sw6.Flush()

@@ -390,7 +390,6 @@ Partial Public Class ultraconfig
 
     Private CNum As Integer
     Private TCNum As Integer
-    Private Star As String
     Private Fnum As Integer
     Private StartUp As String
     Private Other As String
