@@ -586,31 +586,31 @@ Partial Public Class ultraconfig
         Fnum = 0
         tgnum = 0
 
-        Dim myrom, mgame, mfull, rtype, rnum As String
+        Dim name, description, rom, bios, FileDate As String
         If myMrinfo.Exists Then
             Dim FilePath As String = Application.StartupPath & "\cfg\myrominfo.txt"
             Dim myStream As New FileStream(FilePath, FileMode.Open, FileAccess.Read, FileShare.Read)
             Dim myRead As New StreamReader(myStream)
             Dim Node1 As TreeNode
 
-            ' Each record is five lines: number, rom, game, full name, type. Peek is checked only
+            ' Each record is five lines: name, description, rom, bios, date. Peek is checked only
             ' before a record, so the file must hold a whole multiple of five lines.
             Do While myRead.Peek <> -1
-                rnum = myRead.ReadLine
-                myrom = myRead.ReadLine
-                mgame = myRead.ReadLine
-                mfull = myRead.ReadLine
-                rtype = myRead.ReadLine
+                name = myRead.ReadLine
+                description = myRead.ReadLine
+                rom = myRead.ReadLine
+                bios = myRead.ReadLine
+                FileDate = myRead.ReadLine
 
                 With Me.TreeView1.Nodes
-                    ' Child order differs from file order: Nodes(0) is the rom, 1 the number, 2
-                    ' the full name, 3 the type. Code that reads these children by index depends
+                    ' Child order differs from file order: Nodes(0) is the description, 1 the
+                    ' name, 2 the bios, 3 the date. Code that reads these children by index depends
                     ' on this order.
-                    Node1 = .Add(mgame)
-                    Node1.Nodes.Add(myrom)
-                    Node1.Nodes.Add(rnum)
-                    Node1.Nodes.Add(mfull)
-                    Node1.Nodes.Add(rtype)
+                    Node1 = .Add(rom)
+                    Node1.Nodes.Add(description)
+                    Node1.Nodes.Add(name)
+                    Node1.Nodes.Add(bios)
+                    Node1.Nodes.Add(FileDate)
 
                     tgnum = tgnum + 1
                 End With

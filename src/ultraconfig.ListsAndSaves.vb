@@ -92,7 +92,7 @@ Partial Public Class ultraconfig
 
     End Sub
     ''' <summary>
-    ''' favorites.ini holds five-line records with the rom first, which is the same layout SaveFav
+    ''' favorites.ini holds five-line records with the name first, which is the same layout SaveFav
     ''' writes. The four reads into Rnum only skip the rest of the record.
     ''' </summary>
     Public Sub FillFavs()
@@ -102,9 +102,9 @@ Partial Public Class ultraconfig
         If myFile4.Exists Then
             FileReader35 = System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini"
             Dim filestream35 As New System.IO.FileStream(FileReader35, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
-            Dim sr35 As New System.IO.StreamReader(filestream35)  'rom
+            Dim sr35 As New System.IO.StreamReader(filestream35)
             Do While sr35.Peek() <> -1
-                Dim myrom As String = sr35.ReadLine
+                Dim myName As String = sr35.ReadLine
                 Rnum = sr35.ReadLine
 
                 Rnum = sr35.ReadLine
@@ -112,9 +112,9 @@ Partial Public Class ultraconfig
                 Rnum = sr35.ReadLine
                 Dim myTreeNode As TreeNode
                 For Each myTreeNode In TreeView1.Nodes
-                    ' TreeView1 nodes keep the rom in child 1, and that is what is matched here.
-                    ' Every node with that rom gets checked.
-                    If myTreeNode.Nodes(1).Text = myrom Then
+                    ' TreeView1 nodes keep the name in child 1, and that is what is matched here.
+                    ' Every node with that name gets checked.
+                    If myTreeNode.Nodes(1).Text = myName Then
                         TreeView1.SelectedNode = myTreeNode
                         myTreeNode.Checked = True
                     End If
@@ -182,27 +182,27 @@ Partial Public Class ultraconfig
     End Sub
     ''' <summary>
     ''' Favourites are chosen by a leading "*" on the node text, not by the Checked state. The five
-    ''' lines are written rom first to match what FillFavs reads.
+    ''' lines are written name first to match what FillFavs reads.
     ''' </summary>
     Public Sub SaveFav()
         Dim FileReader5 As String = System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini"
         Dim filestream5 As New System.IO.FileStream(FileReader5, System.IO.FileMode.Create, System.IO.FileAccess.Write, FileShare.ReadWrite)
         Dim sw5 As New System.IO.StreamWriter(filestream5)
         Dim myTreeNode As Windows.Forms.TreeNode
-        Dim myDescription, myRom, myCreator, myYear As String
+        Dim myName, myDescription, myRom, myBios, myDate As String
         For Each myTreeNode In TreeView1.Nodes
             If myTreeNode.Text.StartsWith("*") Then
-                ' Drops the one-character "*" so the stored name has no marker.
-                Name = myTreeNode.Text.Substring(1)
+                ' Drops the one-character "*" so the stored rom has no marker.
+                myRom = myTreeNode.Text.Substring(1)
                 myDescription = myTreeNode.Nodes(0).Text
-                myRom = myTreeNode.Nodes(1).Text
-                myCreator = myTreeNode.Nodes(2).Text
-                myYear = myTreeNode.Nodes(3).Text
-                sw5.WriteLine(myRom)
+                myName = myTreeNode.Nodes(1).Text
+                myBios = myTreeNode.Nodes(2).Text
+                myDate = myTreeNode.Nodes(3).Text
+                sw5.WriteLine(myName)
                 sw5.WriteLine(myDescription)
-                sw5.WriteLine(Name)
-                sw5.WriteLine(myCreator)
-                sw5.WriteLine(myYear)
+                sw5.WriteLine(myRom)
+                sw5.WriteLine(myBios)
+                sw5.WriteLine(myDate)
             End If
         Next
         sw5.Flush()
