@@ -8,8 +8,8 @@ Partial Public Class ultraconfig
         InitializeComponent()
 
         ' config.ini holds one value a line, in the order SaveConfig writes them.
-        Dim FileReader3 As String = System.Windows.Forms.Application.StartupPath & "\cfg\config.ini"
-        Dim filestream3 As New System.IO.FileStream(FileReader3, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
+        Dim FilePath As String = System.Windows.Forms.Application.StartupPath & "\cfg\config.ini"
+        Dim filestream3 As New System.IO.FileStream(FilePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
         Dim sr3 As New System.IO.StreamReader(filestream3)
         ResW = sr3.ReadLine '1
         ResH = sr3.ReadLine '2

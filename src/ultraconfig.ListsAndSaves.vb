@@ -8,13 +8,13 @@ Partial Public Class ultraconfig
     ''' </summary>
     Public Sub FillTree2()
         Dim myFile3 As System.IO.FileInfo = New System.IO.FileInfo(System.Windows.Forms.Application.StartupPath & "\cfg\category.txt")
-        Dim FileReader34 As String
+        Dim FilePath As String
         TCNum = 0
         CNum = 0
 
         If myFile3.Exists Then
-            FileReader34 = System.Windows.Forms.Application.StartupPath & "\cfg\category.txt"
-            Dim filestream34 As New System.IO.FileStream(FileReader34, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
+            FilePath = System.Windows.Forms.Application.StartupPath & "\cfg\category.txt"
+            Dim filestream34 As New System.IO.FileStream(FilePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
             Dim sr34 As New System.IO.StreamReader(filestream34)
             Do While sr34.Peek() <> -1
                 Dim myTreeNode As Windows.Forms.TreeNode
@@ -63,11 +63,11 @@ Partial Public Class ultraconfig
     ''' </summary>
     Public Sub FillTree3()
         Dim myFile5 As System.IO.FileInfo = New System.IO.FileInfo(System.Windows.Forms.Application.StartupPath & "\cfg\myrominfo.txt")
-        Dim FileReader36 As String
+        Dim FilePath As String
         If myFile5.Exists Then
             Dim name, description, rom, bios, FileDate As String
-            FileReader36 = System.Windows.Forms.Application.StartupPath & "\cfg\myrominfo.txt"
-            Dim filestream36 As New System.IO.FileStream(FileReader36, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
+            FilePath = System.Windows.Forms.Application.StartupPath & "\cfg\myrominfo.txt"
+            Dim filestream36 As New System.IO.FileStream(FilePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
             Dim sr36 As New System.IO.StreamReader(filestream36)
             Do While sr36.Peek() <> -1
                 Dim myTreeNode As Windows.Forms.TreeNode
@@ -97,11 +97,11 @@ Partial Public Class ultraconfig
     ''' </summary>
     Public Sub FillFavs()
         Dim myFile4 As System.IO.FileInfo = New System.IO.FileInfo(System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini")
-        Dim FileReader35 As String
+        Dim FilePath As String
         Dim Rnum As String
         If myFile4.Exists Then
-            FileReader35 = System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini"
-            Dim filestream35 As New System.IO.FileStream(FileReader35, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
+            FilePath = System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini"
+            Dim filestream35 As New System.IO.FileStream(FilePath, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.Read)
             Dim sr35 As New System.IO.StreamReader(filestream35)
             Do While sr35.Peek() <> -1
                 Dim myName As String = sr35.ReadLine
@@ -130,11 +130,11 @@ Partial Public Class ultraconfig
 
     End Sub
     Public Sub FillAP()
-        Dim FileReader37 As String = System.Windows.Forms.Application.StartupPath & "\cfg\AutoPlay.txt"
-        Dim myFile6 As System.IO.FileInfo = New System.IO.FileInfo(FileReader37)
+        Dim FilePath As String = System.Windows.Forms.Application.StartupPath & "\cfg\AutoPlay.txt"
+        Dim myFile6 As System.IO.FileInfo = New System.IO.FileInfo(FilePath)
         ' Until the first save writes AutoPlay.txt, AutoPlay starts off with no games.
         If myFile6.Exists Then
-            Dim filestream37 As New System.IO.FileStream(FileReader37, IO.FileMode.Open, IO.FileAccess.Read, System.IO.FileShare.Read)
+            Dim filestream37 As New System.IO.FileStream(FilePath, IO.FileMode.Open, IO.FileAccess.Read, System.IO.FileShare.Read)
             Dim sr37 As New System.IO.StreamReader(filestream37)
             Ton = sr37.ReadLine
             Time = sr37.ReadLine
@@ -185,8 +185,8 @@ Partial Public Class ultraconfig
     ''' lines are written name first to match what FillFavs reads.
     ''' </summary>
     Public Sub SaveFav()
-        Dim FileReader5 As String = System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini"
-        Dim filestream5 As New System.IO.FileStream(FileReader5, System.IO.FileMode.Create, System.IO.FileAccess.Write, FileShare.ReadWrite)
+        Dim FilePath As String = System.Windows.Forms.Application.StartupPath & "\cfg\favorites.ini"
+        Dim filestream5 As New System.IO.FileStream(FilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write, FileShare.ReadWrite)
         Dim sw5 As New System.IO.StreamWriter(filestream5)
         Dim myTreeNode As Windows.Forms.TreeNode
         Dim myName, myDescription, myRom, myBios, myDate As String
@@ -215,8 +215,8 @@ Partial Public Class ultraconfig
     ''' </summary>
     Public Sub SaveCat()
         If TreeView2.Enabled Then
-            Dim FileReader7 As String = System.Windows.Forms.Application.StartupPath & "\cfg\category.txt"
-            Dim filestream7 As New System.IO.FileStream(FileReader7, System.IO.FileMode.Create, System.IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
+            Dim FilePath As String = System.Windows.Forms.Application.StartupPath & "\cfg\category.txt"
+            Dim filestream7 As New System.IO.FileStream(FilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
             Dim sw7 As New System.IO.StreamWriter(filestream7)
             Dim mycategoryNode As Windows.Forms.TreeNode
             For Each mycategoryNode In TreeView2.Nodes
@@ -230,8 +230,8 @@ Partial Public Class ultraconfig
         End If
     End Sub
     Public Sub SaveAutoPlay()
-        Dim FileReader6 As String = System.Windows.Forms.Application.StartupPath & "\cfg\AutoPlay.txt"
-        Dim filestream6 As New System.IO.FileStream(FileReader6, IO.FileMode.Create, IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
+        Dim FilePath As String = System.Windows.Forms.Application.StartupPath & "\cfg\AutoPlay.txt"
+        Dim filestream6 As New System.IO.FileStream(FilePath, IO.FileMode.Create, IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
         Dim sw6 As New System.IO.StreamWriter(filestream6)
         ' Ton is the value loaded by FillAP unless changed elsewhere. These two lines must stay
         ' first for FillAP to read them back.
@@ -317,8 +317,8 @@ Partial Public Class ultraconfig
 
         ' config.ini has no keys: each value is known only by its line number. New values go at
         ' the end, because inserting a line shifts the meaning of every later one.
-        Dim FileReader4 As String = System.Windows.Forms.Application.StartupPath & "\cfg\config.ini"
-        Dim filestream4 As New System.IO.FileStream(FileReader4, IO.FileMode.Create, IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
+        Dim FilePath As String = System.Windows.Forms.Application.StartupPath & "\cfg\config.ini"
+        Dim filestream4 As New System.IO.FileStream(FilePath, IO.FileMode.Create, IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
         Dim sw4 As New System.IO.StreamWriter(filestream4)
         sw4.WriteLine(ResW) '1
         sw4.WriteLine(ResH) '2
@@ -398,8 +398,8 @@ Partial Public Class ultraconfig
         filestream4.Close()
     End Sub
     Public Sub SaveOther()
-        Dim FileReader8 As String = System.Windows.Forms.Application.StartupPath & "\cfg\Other.txt"
-        Dim filestream8 As New System.IO.FileStream(FileReader8, System.IO.FileMode.Create, System.IO.FileAccess.Write, FileShare.ReadWrite)
+        Dim FilePath As String = System.Windows.Forms.Application.StartupPath & "\cfg\Other.txt"
+        Dim filestream8 As New System.IO.FileStream(FilePath, System.IO.FileMode.Create, System.IO.FileAccess.Write, FileShare.ReadWrite)
         Dim sw8 As New System.IO.StreamWriter(filestream8)
         ' Write rather than WriteLine, so the text box content is stored exactly, with no added
         ' line break.
