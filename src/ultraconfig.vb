@@ -133,11 +133,7 @@ Partial Public Class ultraconfig
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
-    ''' <summary>
-    ''' The type is unqualified, unlike its neighbours. It resolves only because
-    ''' System.Windows.Forms is imported at project level; the Imports in this file do not cover it.
-    ''' </summary>
-    Friend WithEvents FolderBrowserDialog1 As FolderBrowserDialog
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
